@@ -10,6 +10,13 @@ Public Class AccountDataSetTests
         Return accounts
     End Function
 
+    Private Shared Sub AssertCameBackTyped(result As Object)
+        Dim back = Assert.IsType(Of AccountDataSet)(result)
+        Assert.Same(back.Tables("User"), back.User)
+        Assert.Equal(2, back.User.Count)
+        Assert.Equal("bob", back.User.FindByid_user(1).User_Name)
+    End Sub
+
     <Fact>
     Public Sub KeepsAccounts()
         Dim accounts As New AccountDataSet()
@@ -106,10 +113,7 @@ Public Class AccountDataSetTests
         Dim xml As New StringWriter()
         serializer.Serialize(xml, accounts)
 
-        Dim back = CType(serializer.Deserialize(New StringReader(xml.ToString())), AccountDataSet)
-        Assert.Same(back.Tables("User"), back.User)
-        Assert.Equal(2, back.User.Count)
-        Assert.Equal("bob", back.User.FindByid_user(1).User_Name)
+        AssertCameBackTyped(serializer.Deserialize(New StringReader(xml.ToString())))
     End Sub
 
     <Theory>
@@ -123,9 +127,6 @@ Public Class AccountDataSetTests
         formatter.Serialize(stream, accounts)
         stream.Position = 0
 
-        Dim back = CType(formatter.Deserialize(stream), AccountDataSet)
-        Assert.Same(back.Tables("User"), back.User)
-        Assert.Equal(2, back.User.Count)
-        Assert.Equal("bob", back.User.FindByid_user(1).User_Name)
+        AssertCameBackTyped(formatter.Deserialize(stream))
     End Sub
 End Class
